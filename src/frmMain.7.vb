@@ -51,9 +51,9 @@ Partial Public Class frmMain
         caretPos = 0
     End Sub
     Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
-        ' Clipboard.SetText throws ArgumentNullException for an empty string, so this expects the
-        ' editor to hold some text when Copy is clicked.
-        Clipboard.SetText(txtTextBuffer.Text)
+        ' Clipboard.SetText throws ArgumentNullException for an empty string, so an empty editor
+        ' copies nothing and the clipboard keeps what it held.
+        If txtTextBuffer.Text <> "" Then Clipboard.SetText(txtTextBuffer.Text)
     End Sub
     ''' <summary>
     ''' Each symbol handler below only forwards to mthInsertText. The inserted symbol comes from the

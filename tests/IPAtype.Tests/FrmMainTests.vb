@@ -82,6 +82,8 @@ Public Class FrmMainTests
         Using form As IPAtype.frmMain = ShownForm()
             ClickAll(form.btnBracketSqOpen, form.btnVoicedDentalFricative, form.btnBracketSqClose, form.btnCopy)
             Assert.Equal("[ð]", Clipboard.GetText())
+            ClickAll(form.btnClear, form.btnCopy)
+            Assert.Equal("[ð]", Clipboard.GetText())
         End Using
     End Sub
 
