@@ -9,7 +9,7 @@ Partial Class frmMain
     Friend WithEvents lblVoicedEpiglottalFricative As System.Windows.Forms.Label
     Friend WithEvents lblVoicelessEpiglottalFricative As System.Windows.Forms.Label
     Friend WithEvents lblVoicedLabialPalatalApproximant As System.Windows.Forms.Label
-    Friend WithEvents VoicedLabialVelarApproximant As System.Windows.Forms.Label
+    Friend WithEvents lblVoicedLabialVelarApproximant As System.Windows.Forms.Label
     Friend WithEvents lblVoicelessLabialVelarFricative As System.Windows.Forms.Label
     Friend WithEvents btnVoicelessLabialVelarFricative As System.Windows.Forms.Button
     Friend WithEvents btnVoicedLabialVelarApproximant As System.Windows.Forms.Button
@@ -27,7 +27,7 @@ Partial Class frmMain
     Friend WithEvents btnVoicedAlveoloPalatalFricative As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents btnVoicelessAlveolarAffricate As System.Windows.Forms.Button
-    Friend WithEvents btnVoicelessBilabialAffricate As System.Windows.Forms.Button
+    Friend WithEvents btnVoicelessLabialVelarPlosive As System.Windows.Forms.Button
     Friend WithEvents btnTieBarBottom As System.Windows.Forms.Button
     Friend WithEvents btnTopTieBar As System.Windows.Forms.Button
     Friend WithEvents lblAffricates As System.Windows.Forms.Label

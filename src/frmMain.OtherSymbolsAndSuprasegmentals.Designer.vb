@@ -57,7 +57,7 @@ Partial Public Class frmMain
         Me.TableLayoutPanel7.Controls.Add(Me.lblVoicedEpiglottalFricative, 1, 4)
         Me.TableLayoutPanel7.Controls.Add(Me.lblVoicelessEpiglottalFricative, 1, 3)
         Me.TableLayoutPanel7.Controls.Add(Me.lblVoicedLabialPalatalApproximant, 1, 2)
-        Me.TableLayoutPanel7.Controls.Add(Me.VoicedLabialVelarApproximant, 1, 1)
+        Me.TableLayoutPanel7.Controls.Add(Me.lblVoicedLabialVelarApproximant, 1, 1)
         Me.TableLayoutPanel7.Controls.Add(Me.lblVoicelessLabialVelarFricative, 1, 0)
         Me.TableLayoutPanel7.Controls.Add(Me.btnVoicelessLabialVelarFricative, 0, 0)
         Me.TableLayoutPanel7.Controls.Add(Me.btnVoicedLabialVelarApproximant, 0, 1)
@@ -126,17 +126,17 @@ Partial Public Class frmMain
         Me.lblVoicedLabialPalatalApproximant.Text = "Voiced labial-palatal approx."
         Me.lblVoicedLabialPalatalApproximant.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VoicedLabialVelarApproximant
+        'lblVoicedLabialVelarApproximant
         '
-        Me.VoicedLabialVelarApproximant.AutoSize = True
-        Me.VoicedLabialVelarApproximant.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.VoicedLabialVelarApproximant.Font = New System.Drawing.Font("Times New Roman", 8.25!)
-        Me.VoicedLabialVelarApproximant.Location = New System.Drawing.Point(32, 34)
-        Me.VoicedLabialVelarApproximant.Name = "VoicedLabialVelarApproximant"
-        Me.VoicedLabialVelarApproximant.Size = New System.Drawing.Size(155, 32)
-        Me.VoicedLabialVelarApproximant.TabIndex = 48
-        Me.VoicedLabialVelarApproximant.Text = "Voiced labial-velar approximant"
-        Me.VoicedLabialVelarApproximant.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblVoicedLabialVelarApproximant.AutoSize = True
+        Me.lblVoicedLabialVelarApproximant.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblVoicedLabialVelarApproximant.Font = New System.Drawing.Font("Times New Roman", 8.25!)
+        Me.lblVoicedLabialVelarApproximant.Location = New System.Drawing.Point(32, 34)
+        Me.lblVoicedLabialVelarApproximant.Name = "lblVoicedLabialVelarApproximant"
+        Me.lblVoicedLabialVelarApproximant.Size = New System.Drawing.Size(155, 32)
+        Me.lblVoicedLabialVelarApproximant.TabIndex = 48
+        Me.lblVoicedLabialVelarApproximant.Text = "Voiced labial-velar approximant"
+        Me.lblVoicedLabialVelarApproximant.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lblVoicelessLabialVelarFricative
         '
@@ -386,7 +386,7 @@ Partial Public Class frmMain
         Me.Panel1.Controls.Add(Me.btnTieBarBottom)
         Me.Panel1.Controls.Add(Me.btnTopTieBar)
         Me.Panel1.Controls.Add(Me.btnVoicelessAlveolarAffricate)
-        Me.Panel1.Controls.Add(Me.btnVoicelessBilabialAffricate)
+        Me.Panel1.Controls.Add(Me.btnVoicelessLabialVelarPlosive)
         Me.Panel1.Location = New System.Drawing.Point(226, 715)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(156, 66)
@@ -443,22 +443,22 @@ Partial Public Class frmMain
         Me.btnVoicelessAlveolarAffricate.Text = "t͜s"
         Me.btnVoicelessAlveolarAffricate.UseVisualStyleBackColor = False
         '
-        'btnVoicelessBilabialAffricate
+        'btnVoicelessLabialVelarPlosive
         '
-        Me.btnVoicelessBilabialAffricate.BackColor = System.Drawing.Color.Transparent
-        Me.btnVoicelessBilabialAffricate.FlatAppearance.BorderSize = 0
-        Me.btnVoicelessBilabialAffricate.FlatAppearance.CheckedBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.btnVoicelessBilabialAffricate.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.btnVoicelessBilabialAffricate.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.btnVoicelessBilabialAffricate.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btnVoicelessBilabialAffricate.Font = New System.Drawing.Font("Charis SIL", 11.0!)
-        Me.btnVoicelessBilabialAffricate.Location = New System.Drawing.Point(39, 17)
-        Me.btnVoicelessBilabialAffricate.Margin = New System.Windows.Forms.Padding(0)
-        Me.btnVoicelessBilabialAffricate.Name = "btnVoicelessBilabialAffricate"
-        Me.btnVoicelessBilabialAffricate.Size = New System.Drawing.Size(38, 32)
-        Me.btnVoicelessBilabialAffricate.TabIndex = 55
-        Me.btnVoicelessBilabialAffricate.Text = "k͡p"
-        Me.btnVoicelessBilabialAffricate.UseVisualStyleBackColor = False
+        Me.btnVoicelessLabialVelarPlosive.BackColor = System.Drawing.Color.Transparent
+        Me.btnVoicelessLabialVelarPlosive.FlatAppearance.BorderSize = 0
+        Me.btnVoicelessLabialVelarPlosive.FlatAppearance.CheckedBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnVoicelessLabialVelarPlosive.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnVoicelessLabialVelarPlosive.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnVoicelessLabialVelarPlosive.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnVoicelessLabialVelarPlosive.Font = New System.Drawing.Font("Charis SIL", 11.0!)
+        Me.btnVoicelessLabialVelarPlosive.Location = New System.Drawing.Point(39, 17)
+        Me.btnVoicelessLabialVelarPlosive.Margin = New System.Windows.Forms.Padding(0)
+        Me.btnVoicelessLabialVelarPlosive.Name = "btnVoicelessLabialVelarPlosive"
+        Me.btnVoicelessLabialVelarPlosive.Size = New System.Drawing.Size(38, 32)
+        Me.btnVoicelessLabialVelarPlosive.TabIndex = 55
+        Me.btnVoicelessLabialVelarPlosive.Text = "k͡p"
+        Me.btnVoicelessLabialVelarPlosive.UseVisualStyleBackColor = False
         '
         'lblAffricates
         '

@@ -80,8 +80,8 @@ Partial Public Class frmMain
     mthInsertText(sender, e)
   End Sub
 
-  '[ Voiceless bilabial affricate ]
-  Private Sub btnVoicelessBilabialAffricate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnVoicelessBilabialAffricate.Click
+  '[ Voiceless labial-velar plosive ]
+  Private Sub btnVoicelessLabialVelarPlosive_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnVoicelessLabialVelarPlosive.Click
     mthInsertText(sender, e)
   End Sub
 
